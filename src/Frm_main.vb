@@ -36,10 +36,10 @@ Public Class Frm_main
     End Sub
     Private Sub Frm_main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         'set bk
-        Me.BackgroundImage = Image.FromFile(Application.StartupPath & "\bg_main.jpg")
+        Me.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, "bg_main.jpg"))
         ' Every folder the menus open lies under this path. Without it, End stops the process at
         ' once, and no FormClosing or FormClosed events run.
-        If IO.Directory.Exists("C:\GARVIRO_NET") = False Then
+        If IO.Directory.Exists(My.Settings.DataFolder) = False Then
             MessageBox.Show("ไม่พบข้อมูล C:\GARVIRO_NET โปรดติดตั้งโปรแกมใหม่อีกครั้ง", "GARDENIA_BELL_SCHOOL")
             End
         End If
@@ -63,7 +63,7 @@ Public Class Frm_main
         lbl_title.Text = tsm_music.Text
         ' Closes any open screen and opens Explorer on the folder. No child form is created, so
         ' only the title shows what was chosen.
-        Process.Start("explorer.exe", "C:\GARVIRO_NET\music")
+        Process.Start("explorer.exe", My.Settings.DataFolder & "\music")
     End Sub
     Private Sub tsm_radio_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsm_radio.Click
         Dim frm_result As frm_add_del_radio
@@ -82,12 +82,12 @@ Public Class Frm_main
     Private Sub tsm_bell_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsm_bell.Click
         CloseAllChildForm()
         lbl_title.Text = tsm_bell.Text
-        Process.Start("explorer.exe", "C:\GARVIRO_NET\sound\bell")
+        Process.Start("explorer.exe", My.Settings.DataFolder & "\sound\bell")
     End Sub
     Private Sub tsm_sond_time_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsm_sond_time.Click
         CloseAllChildForm()
         lbl_title.Text = tsm_sond_time.Text
-        Process.Start("explorer.exe", "C:\GARVIRO_NET\sound\time")
+        Process.Start("explorer.exe", My.Settings.DataFolder & "\sound\time")
     End Sub
     Private Sub tsm_voices_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsm_voices.Click
         Dim frm_result As frm_select_voices

@@ -1,7 +1,7 @@
 Imports System.IO
 
 Public Class frm_serial_number
-    Dim pathh As String = "C:\GARVIRO_NET\code\Serial.txt"
+    Dim pathh As String = My.Settings.DataFolder & "\code\Serial.txt"
     Private Sub frm_serial_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         data_to_text()
         lock_screen()

@@ -5,7 +5,7 @@ Imports System.IO
 ''' </summary>
 Public Class frm_add_del_radio
 
-    Dim pathh As String = "C:\GARVIRO_NET\radio_online\radio_online.txt"
+    Dim pathh As String = My.Settings.DataFolder & "\radio_online\radio_online.txt"
     Dim myReader As StreamReader
     ''' <summary>
     ''' Last mode passed to btn_lock; save reads it to decide between adding and editing.

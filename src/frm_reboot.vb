@@ -1,6 +1,6 @@
 Imports System.IO
 Public Class frm_reboot
-    Dim pathh As String = "C:\GARVIRO_NET\reboot\reboot.txt"
+    Dim pathh As String = My.Settings.DataFolder & "\reboot\reboot.txt"
 
     Private Sub frm_serial_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         data_to_text()

@@ -15,36 +15,36 @@ Partial Public Class frm_setting_bell
     ''' exist; a missing folder still throws.
     ''' </summary>
     Private Sub del_file_p()
-        Dim f_0 As String = "C:\GARVIRO_NET\code\p0.txt"
+        Dim f_0 As String = My.Settings.DataFolder & "\code\p0.txt"
         File.Delete(f_0)
-        f_0 = "C:\GARVIRO_NET\code\p1.txt"
+        f_0 = My.Settings.DataFolder & "\code\p1.txt"
         File.Delete(f_0)
-        f_0 = "C:\GARVIRO_NET\code\p2.txt"
+        f_0 = My.Settings.DataFolder & "\code\p2.txt"
         File.Delete(f_0)
-        f_0 = "C:\GARVIRO_NET\code\p3.txt"
+        f_0 = My.Settings.DataFolder & "\code\p3.txt"
         File.Delete(f_0)
     End Sub
     Private Sub goto_p()
         If one_tow = "tow" Then
             Call new_code()
         End If
-        Dim f_0 As String = "C:\GARVIRO_NET\code\p0.txt"
+        Dim f_0 As String = My.Settings.DataFolder & "\code\p0.txt"
         Dim sw As IO.StreamWriter
         File.Delete(f_0)
-        sw = New IO.StreamWriter("C:\GARVIRO_NET\code\p0.txt")
+        sw = New IO.StreamWriter(My.Settings.DataFolder & "\code\p0.txt")
         ' Same "lang|sound|" shape as _p0 from load_data.
         sw.WriteLine(cmb_lang_loop0.Text & "|" & cmb_sound_time2_0.Text & "|", System.Text.Encoding.Default)
         sw.Close()
         If pag = "1" Then
-            f_0 = "C:\GARVIRO_NET\code\p2.txt"
+            f_0 = My.Settings.DataFolder & "\code\p2.txt"
             File.Delete(f_0)
-            sw = New IO.StreamWriter("C:\GARVIRO_NET\code\p2.txt")
+            sw = New IO.StreamWriter(My.Settings.DataFolder & "\code\p2.txt")
             sw.WriteLine(new_code1, System.Text.Encoding.Default)
             sw.Close()
         Else
-            f_0 = "C:\GARVIRO_NET\code\p1.txt"
+            f_0 = My.Settings.DataFolder & "\code\p1.txt"
             File.Delete(f_0)
-            sw = New IO.StreamWriter("C:\GARVIRO_NET\code\p1.txt")
+            sw = New IO.StreamWriter(My.Settings.DataFolder & "\code\p1.txt")
             sw.WriteLine(new_code2, System.Text.Encoding.Default)
             sw.Close()
         End If
@@ -54,9 +54,9 @@ Partial Public Class frm_setting_bell
         Else
             day_on = "off"
         End If
-        f_0 = "C:\GARVIRO_NET\code\p3.txt"
+        f_0 = My.Settings.DataFolder & "\code\p3.txt"
         File.Delete(f_0)
-        sw = New IO.StreamWriter("C:\GARVIRO_NET\code\p3.txt")
+        sw = New IO.StreamWriter(My.Settings.DataFolder & "\code\p3.txt")
         sw.WriteLine(day_on, System.Text.Encoding.Default)
         sw.Close()
     End Sub
@@ -68,19 +68,19 @@ Partial Public Class frm_setting_bell
 
         Dim sw As IO.StreamWriter
 
-        sw = New IO.StreamWriter("C:\GARVIRO_NET\code\p0.txt")
+        sw = New IO.StreamWriter(My.Settings.DataFolder & "\code\p0.txt")
         sw.WriteLine(_p0, System.Text.Encoding.Default)
         sw.Close()
 
-        sw = New IO.StreamWriter("C:\GARVIRO_NET\code\p1.txt")
+        sw = New IO.StreamWriter(My.Settings.DataFolder & "\code\p1.txt")
         sw.WriteLine(_p1, System.Text.Encoding.Default)
         sw.Close()
 
-        sw = New IO.StreamWriter("C:\GARVIRO_NET\code\p2.txt")
+        sw = New IO.StreamWriter(My.Settings.DataFolder & "\code\p2.txt")
         sw.WriteLine(_p2, System.Text.Encoding.Default)
         sw.Close()
 
-        sw = New IO.StreamWriter("C:\GARVIRO_NET\code\p3.txt")
+        sw = New IO.StreamWriter(My.Settings.DataFolder & "\code\p3.txt")
         sw.WriteLine(_p3, System.Text.Encoding.Default)
         sw.Close()
     End Sub
@@ -158,7 +158,7 @@ Partial Public Class frm_setting_bell
     End Sub
     Private Sub load_radio_online_list()
         Dim f_0 As String = ""
-        f_0 = "C:\GARVIRO_NET\radio_online\radio_online.txt"
+        f_0 = My.Settings.DataFolder & "\radio_online\radio_online.txt"
         Dim re As StreamReader
         Dim row, txt, txt_out As String
 
@@ -215,7 +215,7 @@ Partial Public Class frm_setting_bell
 
     End Sub
     Private Sub load_setting_lang()
-        Dim sr As System.IO.StreamReader = New System.IO.StreamReader("C:\GARVIRO_NET\code\setting.txt", System.Text.Encoding.UTF8)
+        Dim sr As System.IO.StreamReader = New System.IO.StreamReader(My.Settings.DataFolder & "\code\setting.txt", System.Text.Encoding.UTF8)
         Dim row As String = sr.ReadLine()
         ' The line needs at least two fields, or arr(1) throws.
         Dim arr() As String = row.Split("|"c)
@@ -240,12 +240,12 @@ Partial Public Class frm_setting_bell
         Next
         ' Label22 comes from the first field of setting.txt; if that folder is missing, GetFiles
         ' throws.
-        directories = IO.Directory.GetFiles("C:\GARVIRO_NET\sound\time\" & Label22.Text & "\" & "voices" & "\")
+        directories = IO.Directory.GetFiles(My.Settings.DataFolder & "\sound\time\" & Label22.Text & "\" & "voices" & "\")
 
         If directories.Length > 0 Then
             For Each f_ In directories
                 ' The loop keeps the last path segment, which is the file name.
-                dTemp = Split(f_, "\")
+                dTemp = Split(f_, IO.Path.DirectorySeparatorChar)
                 For i = 0 To UBound(dTemp)
                     Strings = dTemp(i)
                 Next
@@ -284,13 +284,13 @@ Partial Public Class frm_setting_bell
             cmb_lang_loop(no2).Items.Clear()
         Next
 
-        dirs = IO.Directory.GetDirectories("C:\GARVIRO_NET\sound\time")
+        dirs = IO.Directory.GetDirectories(My.Settings.DataFolder & "\sound\time")
         If dirs.Length > 0 Then
 
             For Each d_ In dirs
                 ' The loop keeps the last path segment, the folder name; every folder under
                 ' sound\time becomes a language choice for all thirteen lists.
-                dTemp = Split(d_, "\")
+                dTemp = Split(d_, IO.Path.DirectorySeparatorChar)
                 For no = 0 To UBound(dTemp)
                     strings = dTemp(no)
                 Next
@@ -306,7 +306,7 @@ Partial Public Class frm_setting_bell
     End Sub
 
     Private Sub load_data()
-        Dim f_ As String = "C:\GARVIRO_NET\code\" & lbl_day_en.Text & ".txt"
+        Dim f_ As String = My.Settings.DataFolder & "\code\" & lbl_day_en.Text & ".txt"
         Dim row As String
         Dim _1 As String
         Dim dg(74) As String

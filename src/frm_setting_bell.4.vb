@@ -6,9 +6,9 @@ Partial Public Class frm_setting_bell
         Dim page As String = ""
         ' "1" loads p1.txt, and any other value loads p2.txt.
         If pag = "1" Then
-            page = "C:\GARVIRO_NET\code\p1.txt"
+            page = My.Settings.DataFolder & "\code\p1.txt"
         Else
-            page = "C:\GARVIRO_NET\code\p2.txt"
+            page = My.Settings.DataFolder & "\code\p2.txt"
         End If
         ' This holds up to 75 fields. The line needs at least 36 (12 slots × 3), or the loops
         ' below split a Nothing, and more than 75 overflows this array.
@@ -233,14 +233,14 @@ Partial Public Class frm_setting_bell
         Dim file As String
         Dim F1 As Array
         Dim i As Integer = 0
-        files = System.IO.Directory.GetDirectories("C:\GARVIRO_NET\sound\time\" & cb_lang & "\time")
+        files = System.IO.Directory.GetDirectories(My.Settings.DataFolder & "\sound\time\" & cb_lang & "\time")
         ' Unlike the per-slot lists, no blank item is added here.
         cmb_sound_time2_0.Items.Clear()
         If files.Length > 0 Then
             For Each file In files
                 ' The inner loop leaves the last path part, which is the folder name, so
                 ' "...\time\bell1" gives "bell1".
-                F1 = Split(file, "\")
+                F1 = Split(file, IO.Path.DirectorySeparatorChar)
                 For i = 0 To UBound(F1)
                     xsx = F1(i)
                 Next
@@ -277,12 +277,12 @@ Partial Public Class frm_setting_bell
             Dim file As String
             Dim F1 As Array
             Dim i_ As Integer = 0
-            files = System.IO.Directory.GetDirectories("C:\GARVIRO_NET\sound\time\" & cmb_lang_loop_(i).Text & "\time")
+            files = System.IO.Directory.GetDirectories(My.Settings.DataFolder & "\sound\time\" & cmb_lang_loop_(i).Text & "\time")
             cmb_sound_time2_(i).Items.Clear()
 
             If files.Length > 0 Then
                 For Each file In files
-                    F1 = Split(file, "\")
+                    F1 = Split(file, IO.Path.DirectorySeparatorChar)
                     For i_ = 0 To UBound(F1)
                         xsx = F1(i_)
                     Next
@@ -300,10 +300,10 @@ Partial Public Class frm_setting_bell
             Dim F2 As Array
             Dim i2_ As Integer = 0
             cmb_voices2_(i).Items.Clear()
-            files2 = System.IO.Directory.GetFiles("C:\GARVIRO_NET\sound\time\" & cmb_lang_loop_(i).Text & "\voices\")
+            files2 = System.IO.Directory.GetFiles(My.Settings.DataFolder & "\sound\time\" & cmb_lang_loop_(i).Text & "\voices\")
             If files2.Length > 0 Then
                 For Each file2 In files2
-                    F2 = Split(file2, "\")
+                    F2 = Split(file2, IO.Path.DirectorySeparatorChar)
                     For i2_ = 0 To UBound(F2)
                         xsx2 = F2(i2_)
                     Next

@@ -171,12 +171,12 @@ Partial Public Class frm_setting_bell
             del_file_p()
 
 
-            Dim all_code As String = ("C:\GARVIRO_NET\code\" & lbl_day_en.Text & ".txt")
+            Dim all_code As String = (My.Settings.DataFolder & "\code\" & lbl_day_en.Text & ".txt")
             ' File.Delete raises no error when the file is missing. The StreamWriter below creates
             ' the file again, or overwrites it, from the path held in lbl_day_en.
             File.Delete(all_code)
 
-            Dim sw As New StreamWriter("C:\GARVIRO_NET\code\" & lbl_day_en.Text & ".txt")
+            Dim sw As New StreamWriter(My.Settings.DataFolder & "\code\" & lbl_day_en.Text & ".txt")
             sw.WriteLine(Trim(new_code_all), Encoding.Default)
             sw.Close()
 
@@ -370,7 +370,7 @@ Partial Public Class frm_setting_bell
         btn_play_sound = {btn_play_sound1, btn_play_sound2, btn_play_sound3, btn_play_sound4, btn_play_sound5, btn_play_sound6, btn_play_sound7, btn_play_sound8, btn_play_sound9, btn_play_sound10, btn_play_sound11, btn_play_sound12}
 
         Dim file_radio_online As String = ""
-        file_radio_online = "C:\GARVIRO_NET\radio_online\radio_online.txt"
+        file_radio_online = My.Settings.DataFolder & "\radio_online\radio_online.txt"
         Dim rowradio As String = ""
         Dim arr_word As String = ""
 
@@ -567,7 +567,7 @@ Partial Public Class frm_setting_bell
         Dim rowcode2 As String = ""
         Dim rowcode3 As String = ""
         Dim rowcode4 As String = ""
-        file_code = ("C:\GARVIRO_NET\code\p0.txt")
+        file_code = (My.Settings.DataFolder & "\code\p0.txt")
         Dim sw As StreamReader
         ' Only the first line is read, as UTF-8. For an empty file ReadLine gives Nothing, and
         ' VB's Trim turns that into "", so the file adds nothing.
@@ -577,21 +577,21 @@ Partial Public Class frm_setting_bell
         sw.Close()
         sw = Nothing
 
-        file_code = ("C:\GARVIRO_NET\code\p1.txt")
+        file_code = (My.Settings.DataFolder & "\code\p1.txt")
         sw = New StreamReader(file_code, Encoding.UTF8)
 
         rowcode2 = sw.ReadLine
         sw.Close()
         sw = Nothing
 
-        file_code = ("C:\GARVIRO_NET\code\p2.txt")
+        file_code = (My.Settings.DataFolder & "\code\p2.txt")
         sw = New StreamReader(file_code, Encoding.UTF8)
 
         rowcode3 = sw.ReadLine
         sw.Close()
         sw = Nothing
 
-        file_code = ("C:\GARVIRO_NET\code\p3.txt")
+        file_code = (My.Settings.DataFolder & "\code\p3.txt")
         sw = New StreamReader(file_code, Encoding.UTF8)
 
         rowcode4 = sw.ReadLine

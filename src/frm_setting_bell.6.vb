@@ -39,14 +39,14 @@ Partial Public Class frm_setting_bell
             Dim time_ As String = ""
             ' Each subfolder of sound\time\<language>\time is one time-call sound set for that
             ' language.
-            Dim sound_time As String() = System.IO.Directory.GetDirectories("C:\ZENNEFEN\sound\time\" & cmb_lang_loop(i).Text & "\time")
+            Dim sound_time As String() = System.IO.Directory.GetDirectories(My.Settings.DataFolder & "\sound\time\" & cmb_lang_loop(i).Text & "\time")
             cmb_sound_time2(i).Items.Clear()
             If sound_time.Length > 0 Then
                 For Each pathdir As String In sound_time
                     ' Only the last path segment is kept. For example,
-                    ' C:\ZENNEFEN\sound\time\A\time\B becomes "B", so the list shows folder names
+                    ' C:\GARVIRO_NET\sound\time\A\time\B becomes "B", so the list shows folder names
                     ' rather than full paths.
-                    Dim pathdirArray() As String = Split(pathdir, "\")
+                    Dim pathdirArray() As String = Split(pathdir, IO.Path.DirectorySeparatorChar)
                     For j As Integer = 0 To UBound(pathdirArray)
                         time_ = pathdirArray(j)
                     Next
@@ -61,10 +61,10 @@ Partial Public Class frm_setting_bell
             cmb_voices2(i).Items.Clear()
             ' Voice files for the slot come from sound\time\<language>\voices, using the same
             ' language as the sound sets above.
-            Dim voices As String() = System.IO.Directory.GetFiles("C:\ZENNEFEN\sound\time\" & cmb_lang_loop(i).Text & "\voices\")
+            Dim voices As String() = System.IO.Directory.GetFiles(My.Settings.DataFolder & "\sound\time\" & cmb_lang_loop(i).Text & "\voices\")
             If voices.Length > 0 Then
                 For Each pathdir As String In voices
-                    Dim pathdirArray() As String = Split(pathdir, "\")
+                    Dim pathdirArray() As String = Split(pathdir, IO.Path.DirectorySeparatorChar)
                     For j As Integer = 0 To UBound(pathdirArray)
                         voices_ = pathdirArray(j)
                     Next
@@ -91,7 +91,7 @@ Partial Public Class frm_setting_bell
 
     ''' <summary>
     ''' Turns the Thai day name into the three-letter English code that names the schedule file
-    ''' under C:\ZENNEFEN\code. Any text that matches none of the first six names, including blank,
+    ''' under C:\GARVIRO_NET\code. Any text that matches none of the first six names, including blank,
     ''' gives "Sat".
     ''' </summary>
     Private Sub cmb_day_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_day.SelectedIndexChanged
@@ -142,12 +142,12 @@ Partial Public Class frm_setting_bell
             ' same-day copy never reaches the delete.
             If lbl_day_copy.Text <> lbl_day_en.Text Then
                 'ลบไฟล์ก่อน
-                filedelete = "C:\ZENNEFEN\code\" & lbl_day_copy.Text & ".txt"
+                filedelete = My.Settings.DataFolder & "\code\" & lbl_day_copy.Text & ".txt"
                 ' File.Copy with two arguments will not overwrite an existing file, so the old
                 ' target is deleted first. File.Delete does not fail when the target file does not
                 ' exist yet.
                 System.IO.File.Delete(filedelete)
-                System.IO.File.Copy("C:\ZENNEFEN\code\" & lbl_day_en.Text & ".txt", "C:\ZENNEFEN\code\" & lbl_day_copy.Text & ".txt")
+                System.IO.File.Copy(My.Settings.DataFolder & "\code\" & lbl_day_en.Text & ".txt", My.Settings.DataFolder & "\code\" & lbl_day_copy.Text & ".txt")
                 MessageBox.Show("คัดลอกข้อมูลเรียบร้อย", "คัดลอกข้อมูล")
             End If
         End If
@@ -166,7 +166,7 @@ Partial Public Class frm_setting_bell
                                           cmb_voices6, cmb_voices7, cmb_voices8, cmb_voices9, cmb_voices10, _
                                           cmb_voices11, cmb_voices12}
         stop_sound()
-        mp3file = "file:///C:/ZENNEFEN/sound/time/" & Label22.Text & "/voices/" & cmb_voices(i).Text & ".mp3"
+        mp3file = New Uri(My.Settings.DataFolder).AbsoluteUri & "/sound/time/" & Label22.Text & "/voices/" & cmb_voices(i).Text & ".mp3"
         Call play_sound(mp3file)
     End Sub
     ''' <summary>
@@ -183,7 +183,7 @@ Partial Public Class frm_setting_bell
                                           cmb_voices2_6, cmb_voices2_7, cmb_voices2_8, cmb_voices2_9, cmb_voices2_10, _
                                           cmb_voices2_11, cmb_voices2_12}
 
-        mp3file = "file:///C:/ZENNEFEN/sound/time/" & cmb_lang_loop(i).Text & "/voices/" & cmb_voices2(i).Text & ".mp3"
+        mp3file = New Uri(My.Settings.DataFolder).AbsoluteUri & "/sound/time/" & cmb_lang_loop(i).Text & "/voices/" & cmb_voices2(i).Text & ".mp3"
         Call play_sound(mp3file)
     End Sub
     ''' <summary>
@@ -387,7 +387,7 @@ Partial Public Class frm_setting_bell
     ''' </summary>
     Private Sub cmb_radio_online2_(ByVal select_ As Integer)
         Dim txtpath1 As String = ""
-        txtpath1 = "C:\ZENNEFEN\radio_online\radio_online.txt"
+        txtpath1 = My.Settings.DataFolder & "\radio_online\radio_online.txt"
 
         Dim sFileName As String
         sFileName = ""

@@ -1,5 +1,5 @@
 Public Class frm_setting_main
-    Dim pathh As String = "C:\GARVIRO_NET\code\Setting.txt"
+    Dim pathh As String = My.Settings.DataFolder & "\code\Setting.txt"
     Dim str_loop As String = ""
     Dim str_music_mode As String = ""
     Dim time_arr As Array
@@ -37,10 +37,10 @@ Public Class frm_setting_main
         Dim i As Integer = 0
         '/////////////////////////
         cb_lang.Items.Clear()
-        strFiles = System.IO.Directory.GetDirectories("C:\GARVIRO_NET\sound\time")
+        strFiles = System.IO.Directory.GetDirectories(My.Settings.DataFolder & "\sound\time")
         If strFiles.Length > 0 Then
             For Each file In strFiles
-                Part_file = Split(file, "\")
+                Part_file = Split(file, IO.Path.DirectorySeparatorChar)
                 ' This keeps the last path segment, which is the folder or file name without its
                 ' directory.
                 For i = 0 To UBound(Part_file)
@@ -60,10 +60,10 @@ Public Class frm_setting_main
         Dim i As Integer = 0
         '/////////////////////////
         cb_oot_a.Items.Clear()
-        strFiles = System.IO.Directory.GetFiles("C:\GARVIRO_NET\sound\bell")
+        strFiles = System.IO.Directory.GetFiles(My.Settings.DataFolder & "\sound\bell")
         If strFiles.Length > 0 Then
             For Each file In strFiles
-                Part_file = Split(file, "\")
+                Part_file = Split(file, IO.Path.DirectorySeparatorChar)
                 For i = 0 To UBound(Part_file)
                     File_Name = Part_file(i)
                 Next i
@@ -87,10 +87,10 @@ Public Class frm_setting_main
         Dim i As Integer = 0
         '/////////////////////////
         cb_oot_b.Items.Clear()
-        strFiles = System.IO.Directory.GetFiles("C:\GARVIRO_NET\sound\bell")
+        strFiles = System.IO.Directory.GetFiles(My.Settings.DataFolder & "\sound\bell")
         If strFiles.Length > 0 Then
             For Each file In strFiles
-                Part_file = Split(file, "\")
+                Part_file = Split(file, IO.Path.DirectorySeparatorChar)
                 For i = 0 To UBound(Part_file)
                     File_Name = Part_file(i)
                 Next i
@@ -111,11 +111,11 @@ Public Class frm_setting_main
         Dim i As Integer = 0
         ' The parameter hides the control of the same name. It holds the language folder name, so
         ' the voices are read from sound\time\<language>\time.
-        strFiles = System.IO.Directory.GetDirectories("C:\GARVIRO_NET\sound\time\" & cb_lang & "\time")
+        strFiles = System.IO.Directory.GetDirectories(My.Settings.DataFolder & "\sound\time\" & cb_lang & "\time")
         cb_sound_time.Items.Clear()
         If strFiles.Length > 0 Then
             For Each file In strFiles
-                Part_file = Split(file, "\")
+                Part_file = Split(file, IO.Path.DirectorySeparatorChar)
                 For i = 0 To UBound(Part_file)
                     File_Name = Part_file(i)
                 Next i
@@ -135,10 +135,10 @@ Public Class frm_setting_main
         Dim i As Integer = 0
         '/////////////////////////
         cb_declare_a.Items.Clear()
-        strFiles = System.IO.Directory.GetFiles("C:\GARVIRO_NET\sound\bell")
+        strFiles = System.IO.Directory.GetFiles(My.Settings.DataFolder & "\sound\bell")
         If strFiles.Length > 0 Then
             For Each file In strFiles
-                Part_file = Split(file, "\")
+                Part_file = Split(file, IO.Path.DirectorySeparatorChar)
                 For i = 0 To UBound(Part_file)
                     File_Name = Part_file(i)
                 Next i
@@ -159,10 +159,10 @@ Public Class frm_setting_main
         Dim i As Integer = 0
         '/////////////////////////
         cb_declare_b.Items.Clear()
-        strFiles = System.IO.Directory.GetFiles("C:\GARVIRO_NET\sound\bell")
+        strFiles = System.IO.Directory.GetFiles(My.Settings.DataFolder & "\sound\bell")
         If strFiles.Length > 0 Then
             For Each file In strFiles
-                Part_file = Split(file, "\")
+                Part_file = Split(file, IO.Path.DirectorySeparatorChar)
                 For i = 0 To UBound(Part_file)
                     File_Name = Part_file(i)
                 Next i
@@ -180,7 +180,7 @@ Public Class frm_setting_main
         Dim pathh As String = ""
         Dim line_one As String
         Dim line As String
-        pathh = "C:\GARVIRO_NET\radio_online\radio_online.txt"
+        pathh = My.Settings.DataFolder & "\radio_online\radio_online.txt"
         line_one = ""
         line = ""
         Dim c As Char = "|"
@@ -351,7 +351,7 @@ Public Class frm_setting_main
         stop_sound()
         ' The preview path adds ".mp3" back onto the listed name, because the lists hold names
         ' without their extension.
-        mp3file = "file:///C:/GARVIRO_NET/sound/bell/" & cb_oot_a.Text & ".mp3"
+        mp3file = New Uri(My.Settings.DataFolder).AbsoluteUri & "/sound/bell/" & cb_oot_a.Text & ".mp3"
         AxVLCPlugin21.playlist.add(mp3file)
         AxVLCPlugin21.playlist.play()
     End Sub
@@ -368,21 +368,21 @@ Public Class frm_setting_main
     End Sub
     Private Sub btn_test_oot_b_Click(sender As Object, e As EventArgs) Handles btn_test_oot_b.Click
         stop_sound()
-        mp3file = "file:///C:/GARVIRO_NET/sound/bell/" & cb_oot_b.Text & ".mp3"
+        mp3file = New Uri(My.Settings.DataFolder).AbsoluteUri & "/sound/bell/" & cb_oot_b.Text & ".mp3"
         AxVLCPlugin21.playlist.add(mp3file)
         AxVLCPlugin21.playlist.play()
     End Sub
 
     Private Sub btn_declare_a_Click(sender As Object, e As EventArgs) Handles btn_declare_a.Click
         stop_sound()
-        mp3file = "file:///C:/GARVIRO_NET/sound/bell/" & cb_declare_a.Text & ".mp3"
+        mp3file = New Uri(My.Settings.DataFolder).AbsoluteUri & "/sound/bell/" & cb_declare_a.Text & ".mp3"
         AxVLCPlugin21.playlist.add(mp3file)
         AxVLCPlugin21.playlist.play()
     End Sub
 
     Private Sub btn_declare_b_Click(sender As Object, e As EventArgs) Handles btn_declare_b.Click
         stop_sound()
-        mp3file = "file:///C:/GARVIRO_NET/sound/bell/" & cb_declare_b.Text & ".mp3"
+        mp3file = New Uri(My.Settings.DataFolder).AbsoluteUri & "/sound/bell/" & cb_declare_b.Text & ".mp3"
         AxVLCPlugin21.playlist.add(mp3file)
         AxVLCPlugin21.playlist.play()
     End Sub
@@ -411,20 +411,20 @@ Public Class frm_setting_main
     Private Sub Test_sound_time()
         stop_sound()
         '/////
-        mp3file = "file:///C:/GARVIRO_NET/sound/time/" & cb_lang.Text & "/time/" & cb_sound_time.Text & "/now.mp3"
+        mp3file = New Uri(My.Settings.DataFolder).AbsoluteUri & "/sound/time/" & cb_lang.Text & "/time/" & cb_sound_time.Text & "/now.mp3"
         AxVLCPlugin21.playlist.add(mp3file)
         '/////
-        mp3file = "file:///C:/GARVIRO_NET/sound/time/" & cb_lang.Text & "/time/" & cb_sound_time.Text & "/" & lbl_time_h.Text & ".mp3"
+        mp3file = New Uri(My.Settings.DataFolder).AbsoluteUri & "/sound/time/" & cb_lang.Text & "/time/" & cb_sound_time.Text & "/" & lbl_time_h.Text & ".mp3"
         AxVLCPlugin21.playlist.add(mp3file)
         '/////
-        mp3file = "file:///C:/GARVIRO_NET/sound/time/" & cb_lang.Text & "/time/" & cb_sound_time.Text & "/" & "hour.mp3"
+        mp3file = New Uri(My.Settings.DataFolder).AbsoluteUri & "/sound/time/" & cb_lang.Text & "/time/" & cb_sound_time.Text & "/" & "hour.mp3"
         AxVLCPlugin21.playlist.add(mp3file)
         '/////
         If lbl_time_m.Text <> "0" Then
-            mp3file = "file:///C:/GARVIRO_NET/sound/time/" & cb_lang.Text & "/time/" & cb_sound_time.Text & "/" & lbl_time_m.Text & ".mp3"
+            mp3file = New Uri(My.Settings.DataFolder).AbsoluteUri & "/sound/time/" & cb_lang.Text & "/time/" & cb_sound_time.Text & "/" & lbl_time_m.Text & ".mp3"
             AxVLCPlugin21.playlist.add(mp3file)
             '/////
-            mp3file = "file:///C:/GARVIRO_NET/sound/time/" & cb_lang.Text & "/time/" & cb_sound_time.Text & "/" & "minute.mp3"
+            mp3file = New Uri(My.Settings.DataFolder).AbsoluteUri & "/sound/time/" & cb_lang.Text & "/time/" & cb_sound_time.Text & "/" & "minute.mp3"
             AxVLCPlugin21.playlist.add(mp3file)
         End If
         AxVLCPlugin21.playlist.play()
@@ -462,7 +462,7 @@ Public Class frm_setting_main
         Dim pathh As String = ""
         Dim line_one As String
         Dim line As String
-        pathh = "C:\GARVIRO_NET\radio_online\radio_online.txt"
+        pathh = My.Settings.DataFolder & "\radio_online\radio_online.txt"
         line_one = ""
         line = ""
         Dim c As Char = "|"

@@ -80,12 +80,12 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
 
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\music", Trim(cmb_usb.Text) & "\GARVIRO_NET\music", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\music", Trim(cmb_usb.Text) & "\GARVIRO_NET\music", True)
             ' Every branch without "u" still copies the update folder and then removes this one
             ' file from it. The branches with "u" keep it.
             System.IO.File.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update\pluck_time_school_2.gambas")
@@ -100,12 +100,12 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
 
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\wifi", Trim(cmb_usb.Text) & "\GARVIRO_NET\wifi", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\wifi", Trim(cmb_usb.Text) & "\GARVIRO_NET\wifi", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
 
             System.IO.File.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update\pluck_time_school_2.gambas")
         End If
@@ -118,11 +118,11 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
 
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
 
         End If
         If txt_cb.Text = "mw" Then
@@ -134,13 +134,13 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\wifi", Trim(cmb_usb.Text) & "\GARVIRO_NET\wifi", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\music", Trim(cmb_usb.Text) & "\GARVIRO_NET\music", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\wifi", Trim(cmb_usb.Text) & "\GARVIRO_NET\wifi", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\music", Trim(cmb_usb.Text) & "\GARVIRO_NET\music", True)
 
             System.IO.File.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update\pluck_time_school_2.gambas")
         End If
@@ -154,12 +154,12 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
 
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\music", Trim(cmb_usb.Text) & "\GARVIRO_NET\music", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\music", Trim(cmb_usb.Text) & "\GARVIRO_NET\music", True)
 
         End If
         If txt_cb.Text = "wu" Then
@@ -171,12 +171,12 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
 
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\wifi", Trim(cmb_usb.Text) & "\GARVIRO_NET\wifi", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\wifi", Trim(cmb_usb.Text) & "\GARVIRO_NET\wifi", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
 
         End If
         If txt_cb.Text = "mwu" Then
@@ -185,7 +185,7 @@ Public Class frm_usb
             ' Any other folder in it is deleted, and every folder under C:\GARVIRO_NET is copied,
             ' not just the named ones.
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET", Trim(cmb_usb.Text) & "\GARVIRO_NET", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder, Trim(cmb_usb.Text) & "\GARVIRO_NET", True)
         End If
 
         ' An empty key means no box is checked. txt_cb also stays empty until a CheckedChanged
@@ -199,11 +199,11 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
 
 
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
-            My.Computer.FileSystem.CopyDirectory("C:\GARVIRO_NET\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
+            My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
 
             System.IO.File.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update\pluck_time_school_2.gambas")
         End If

@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Text
 
 Public Class frm_wifi
-    Dim pathh As String = "C:\GARVIRO_NET\wifi\ssid_pass.txt"
-    Dim pathh2 As String = "C:\GARVIRO_NET\wifi\wpa_supplicant.conf"
+    Dim pathh As String = My.Settings.DataFolder & "\wifi\ssid_pass.txt"
+    Dim pathh2 As String = My.Settings.DataFolder & "\wifi\wpa_supplicant.conf"
 
     Private Sub frm_serial_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call data_to_text()

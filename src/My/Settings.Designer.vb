@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("C:\GARVIRO_NET")> _
+        Public ReadOnly Property DataFolder() As String
+            Get
+                Return CType(Me("DataFolder"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
