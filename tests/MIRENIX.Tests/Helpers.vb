@@ -28,6 +28,11 @@ Friend Module Ui
         Return MainWindow.MdiChildren.OfType(Of T)().Single()
     End Function
 
+    ''' <summary>Clicks a control that has no PerformClick, such as a label.</summary>
+    Friend Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
     Friend Function ReadData(ByVal data As String, ByVal file As String) As String
         Return IO.File.ReadAllText(Path.Combine(data, file))
     End Function
@@ -99,8 +104,9 @@ Friend Module Driver
     ''' <summary>Starts this assembly as the driver under Mono and returns what it printed.</summary>
     Friend Function Run(ByVal ParamArray args() As String) As String
         Dim start As New ProcessStartInfo("mono", """" & GetType(Driver).Assembly.Location & """ " & String.Join(" ", args.Select(Function(a) """" & a & """"))) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
         Using p As Process = Process.Start(start)
+            p.BeginErrorReadLine()
             Dim output As String = p.StandardOutput.ReadToEnd()
             Assert.True(p.WaitForExit(60000), "the program did not end")
             Return output
