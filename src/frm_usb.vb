@@ -270,9 +270,8 @@ Public Class frm_usb
             cb_update.Enabled = False
         Else
             btn_ok.Enabled = True
-            ' Windows paths are case-insensitive, so this matches the GARVIRO_NET folder that
-            ' copy_data writes.
-            If System.IO.Directory.Exists(cmb_usb.Text & "\" & "garviro_net") Then
+            ' This checks for the GARVIRO_NET folder under the name copy_data writes.
+            If System.IO.Directory.Exists(cmb_usb.Text & "\" & "GARVIRO_NET") Then
                 cb_add_music.Enabled = True
                 cb_wifi.Enabled = True
                 cb_update.Enabled = True
