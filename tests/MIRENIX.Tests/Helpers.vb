@@ -19,7 +19,7 @@ Friend Module Ui
         My.Computer.FileSystem.CopyDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GARVIRO_NET"), data)
         MIRENIX.My.MySettings.Default("DataFolder") = data
         If Not MainWindow.Visible Then MainWindow.Show()
-        MainWindow.CloseAllChildForm()
+        Played(Sub() MainWindow.CloseAllChildForm())
         Application.DoEvents()
         Return data
     End Function

@@ -6,6 +6,7 @@ Public Class StartAndExitTests
     Public Sub Start_OpensMainWindowOnDataFolder_AndEndsWithMessageWhenFolderIsMissing()
         Dim data As String = NewData()
         Assert.True(MainWindow.Visible)
+        Assert.NotNull(MainWindow.BackgroundImage)
         Dim output As String = Run(Path.Combine(Path.GetDirectoryName(data), "missing"))
         Assert.Contains("message: GARDENIA_BELL_SCHOOL", output)
         Assert.DoesNotContain("program returned", output)
