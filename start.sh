@@ -12,6 +12,6 @@ dotnet build "$ROOT/stubs/explorer/explorer.vbproj" -nologo -v q
 BIN="$ROOT/src/bin/Debug/net48"
 sed -i "s|<value>.*</value>|<value>$DATA</value>|" "$BIN/MIRENIX.exe.config"
 cd "$ROOT/stubs/explorer/bin/Debug/net48"
-XVFB=""
-[ -n "$DISPLAY" ] || XVFB="xvfb-run -a"
-MONO_IOMAP=all exec $XVFB mono "$BIN/MIRENIX.exe"
+XVFB=()
+[ -n "$DISPLAY" ] || XVFB=(xvfb-run -a -s "-screen 0 1920x1080x24")
+MONO_IOMAP=all exec "${XVFB[@]}" mono "$BIN/MIRENIX.exe"
