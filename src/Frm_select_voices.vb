@@ -9,7 +9,7 @@ Public Class frm_select_voices
     End Sub
     ''' <summary>
     ''' Fills cb_lang with the last path segment of each folder under sound\time, so
-    ''' My.Settings.DataFolder & "\sound\time\th" lists "th". GetDirectories throws if that folder is missing.
+    ''' "C:\GARVIRO_NET\sound\time\th" lists "th". GetDirectories throws if that folder is missing.
     ''' </summary>
     Private Sub load_folder()
         Dim rn As String = ""
