@@ -71,11 +71,7 @@ Public Class SdCardTests
     Private Shared Function Save(ByVal f As frm_usb) As String
         Return Answer(DialogResult.Yes, Sub()
                                             Click(f.btn_ok)
-                                            Dim until As Date = Now.AddSeconds(10)
-                                            While Not f.IsDisposed AndAlso Now < until
-                                                Application.DoEvents()
-                                                Threading.Thread.Sleep(20)
-                                            End While
+                                            PumpUntil(Function() f.IsDisposed, 10)
                                         End Sub)
     End Function
 

@@ -33,6 +33,15 @@ Friend Module Ui
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Runs the message loop until done is true or the seconds have passed.</summary>
+    Friend Sub PumpUntil(ByVal done As Func(Of Boolean), ByVal seconds As Integer)
+        Dim until As Date = Now.AddSeconds(seconds)
+        While Not done() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
     Friend Function ReadData(ByVal data As String, ByVal file As String) As String
         Return IO.File.ReadAllText(Path.Combine(data, file))
     End Function

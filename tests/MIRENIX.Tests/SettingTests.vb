@@ -73,11 +73,7 @@ Public Class SettingMainTests
                           f.btn_test_sound_time.PerformClick()
                           Assert.False(f.btn_test_oot_a.Enabled)
                           Assert.False(f.btn_test_sound_time.Enabled)
-                          Dim until As Date = Now.AddSeconds(5)
-                          While f.time_now.Enabled AndAlso Now < until
-                              Application.DoEvents()
-                              Threading.Thread.Sleep(20)
-                          End While
+                          PumpUntil(Function() Not f.time_now.Enabled, 5)
                       End Sub)
     End Function
 
