@@ -33,7 +33,7 @@ Public Class frm_add_del_radio
         str_R_L = myReader.ReadLine()
         out_ALL = str_R_L
         ' Only the first line of the file is read; empty entries between separators are skipped.
-        Dim arr_sys() As String = str_R_L.Split("|")
+        Dim arr_sys() As String = Split(str_R_L, "|")
         For out_i = 0 To UBound(arr_sys)
             str_L = arr_sys(out_i)
             If Not arr_sys(out_i) = "" Then
@@ -142,22 +142,28 @@ Public Class frm_add_del_radio
         btn_lock("btn_lock_edit")
     End Sub
     Private Sub btn_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save.Click
-        Dim text As String = System.IO.File.ReadAllText(pathh, System.Text.Encoding.Default)
+        Dim text As String = System.IO.File.ReadAllText(pathh, System.Text.Encoding.UTF8)
         If txt_radio.Text = "" Then
             MessageBox.Show("กรุณาป้อนรายการคลื่นวิทยุ", "รายการวิทยุออนไลน์")
             txt_radio.Focus()
         Else
             If btn_send = "btn_lock_add" Then
                 ' The whole stored line is replaced by itself plus "|" and the new entry, so "a|b"
-                ' becomes "a|b|url note".
-                text = text.Replace(Trim(txt_radio_all.Text), Trim(txt_radio_all.Text & "|" & Trim(txt_radio.Text & " " & txt_note.Text)))
+                ' becomes "a|b|url note". A blank stored line gets the new entry in front.
+                If Trim(txt_radio_all.Text) = "" Then
+                    text = Trim(txt_radio.Text & " " & txt_note.Text) & text
+                Else
+                    text = text.Replace(Trim(txt_radio_all.Text), Trim(txt_radio_all.Text & "|" & Trim(txt_radio.Text & " " & txt_note.Text)))
+                End If
                 System.IO.File.WriteAllText(pathh, text, System.Text.Encoding.UTF8)
                 ' Collapses an empty slot left between separators, e.g. "a||c" becomes "a|c".
                 text = text.Replace("||", "|")
                 System.IO.File.WriteAllText(pathh, text, System.Text.Encoding.UTF8)
             End If
             If btn_send = "btn_lock_edit" Then
-                text = text.Replace(Trim(txt_radio_select.Text), Trim(txt_radio.Text & " " & txt_note.Text))
+                ' Only whole entries between separators of the stored line are replaced.
+                Dim entries As String = ("|" & txt_radio_all.Text & "|").Replace("|" & txt_radio_select.Text & "|", "|" & Trim(txt_radio.Text & " " & txt_note.Text) & "|")
+                text = text.Replace(txt_radio_all.Text, entries.Substring(1, entries.Length - 2))
                 System.IO.File.WriteAllText(pathh, text, System.Text.Encoding.UTF8)
                 text = text.Replace("||", "|")
                 System.IO.File.WriteAllText(pathh, text, System.Text.Encoding.UTF8)
@@ -167,11 +173,12 @@ Public Class frm_add_del_radio
     End Sub
     Private Sub btn_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_del.Click
         If MessageBox.Show("คุณต้องการลบรายการคลื่นวิทยุนี้ หรือไม่?", "ยืนยันการลบข้อมูล", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
-            Dim text As String = System.IO.File.ReadAllText(pathh, System.Text.Encoding.Default)
+            Dim text As String = System.IO.File.ReadAllText(pathh, System.Text.Encoding.UTF8)
 
-            ' Removes every occurrence of the selected entry text, leaving its separators; "a|b|c"
-            ' minus "b" gives "a||c".
-            text = text.Replace(Trim(txt_radio_select.Text), "")
+            ' Removes every whole entry of the stored line equal to the selected one, leaving its
+            ' separators; "a|b|c" minus "b" gives "a||c".
+            Dim entries As String = ("|" & txt_radio_all.Text & "|").Replace("|" & txt_radio_select.Text & "|", "||")
+            text = text.Replace(txt_radio_all.Text, entries.Substring(1, entries.Length - 2))
             System.IO.File.WriteAllText(pathh, text, System.Text.Encoding.UTF8)
             text = text.Replace("||", "|")
             System.IO.File.WriteAllText(pathh, text, System.Text.Encoding.UTF8)

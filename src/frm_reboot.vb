@@ -20,14 +20,17 @@ Public Class frm_reboot
         Dim myReader As StreamReader
 
         Dim arr_data(3) As String
-        myReader = New StreamReader(pathh, System.Text.Encoding.UTF8)
+        ' Expects a line like "Mon|7|05"; a missing or empty file, or a missing field, leaves its
+        ' boxes blank.
+        If File.Exists(pathh) Then
+            myReader = New StreamReader(pathh, System.Text.Encoding.UTF8)
 
-        Str = myReader.ReadLine
-        ' Expects a line like "Mon|7|05"; an empty file makes ReadLine return Nothing, and fewer
-        ' than three fields make the indexing below throw.
-        arr_data = Str.Split("|")
-        myReader.Close()
-        myReader = Nothing
+            Str = myReader.ReadLine
+            arr_data = Split(Str, "|")
+            ReDim Preserve arr_data(2)
+            myReader.Close()
+            myReader = Nothing
+        End If
 
         ' Hour is saved unpadded and minute two-digit, matching the drop-down item lists.
         cmb_day.Text = Trim(arr_data(0))

@@ -184,9 +184,8 @@ Partial Public Class frm_setting_bell
         row = re.ReadLine()
         re.Close()
         re = Nothing
-        ' Only the first line of the station file is read. If the file is empty, row is Nothing
-        ' and Split throws.
-        dg = row.Split("|"c)
+        ' Only the first line of the station file is read. An empty file lists no station.
+        dg = Split(row, "|")
         For no = 0 To UBound(dg)
             txt = dg(no)
             txt_out = txt
@@ -250,10 +249,10 @@ Partial Public Class frm_setting_bell
                     Strings = dTemp(i)
                 Next
                 ' Only the parts before the first dot and after it are used, so "a.b.mp3" is
-                ' skipped, "A.MP3" is skipped because the test is case-sensitive, and a file name
-                ' with no dot throws.
+                ' skipped, "A.MP3" is skipped because the test is case-sensitive, and so is a file
+                ' name with no dot.
                 arr = Split(Strings, ".")
-                If arr(1) = "mp3" Then ' 0 if filename, 1 if extention 
+                If UBound(arr) > 0 AndAlso arr(1) = "mp3" Then ' 0 if filename, 1 if extention 
                     For i = 0 To 11
                         cmb_voices(i).Items.Add(arr(0)) ' 0 if filename, 1 if extention 
                     Next

@@ -311,7 +311,7 @@ Partial Public Class frm_setting_bell
                     ' is exactly lowercase "mp3". "hello.mp3" gives "hello", while "Hello.MP3" and
                     ' "a.b.mp3" are skipped.
                     Dim Fversion As Array = Split(xsx2, ".")
-                    If Fversion(1) = "mp3" Then
+                    If UBound(Fversion) > 0 AndAlso Fversion(1) = "mp3" Then
                         cmb_voices2_(i).Items.Add(Fversion(0))
                     End If
                 Next

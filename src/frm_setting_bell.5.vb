@@ -177,7 +177,7 @@ Partial Public Class frm_setting_bell
             File.Delete(all_code)
 
             Dim sw As New StreamWriter(My.Settings.DataFolder & "\code\" & lbl_day_en.Text & ".txt")
-            sw.WriteLine(Trim(new_code_all), Encoding.Default)
+            sw.WriteLine(Trim(new_code_all))
             sw.Close()
 
             ' The form is reloaded and then locked, so it shows the saved values and needs
@@ -381,8 +381,8 @@ Partial Public Class frm_setting_bell
         Dim key As Integer = 0
         Dim ov_name(24) As String
 
-        ' Only the first line of radio_online.txt is read. The file must exist, and an empty file
-        ' leaves rowradio as Nothing, so the Split below fails.
+        ' Only the first line of radio_online.txt is read. The file must exist; an empty file
+        ' gives no entry to match.
         sw = New StreamReader(file_radio_online, System.Text.Encoding.Default)
         rowradio = sw.ReadLine
         sw.Close()
@@ -390,28 +390,30 @@ Partial Public Class frm_setting_bell
 
         ' Entries are separated by "|". In each entry the first space-separated word is skipped,
         ' and the rest is the name shown in cmb_radio_online.
-        Dim arrHTML() As String = (rowradio.Split("|")) 'ตัวแปรชื่อarrHTML เพื่อแยกตัวแปร
+        Dim arrHTML() As String = (Split(rowradio, "|")) 'ตัวแปรชื่อarrHTML เพื่อแยกตัวแปร
         For k = 0 To 11 Step 1
+            key = -1
             For q As Integer = 0 To UBound(arrHTML) Step 1
                 pw = ""
                 pw = arrHTML(q)
                 Dim arr_file_word() As String = (pw.Split(" "))
                 arr_word = ""
-                ' The name is rebuilt one word at a time and compared after each word, so a match
-                ' on any leading run of words counts. When several entries match, the last one in
-                ' the file wins.
+                ' The name is rebuilt from its words and compared whole. When several entries
+                ' match, the last one in the file wins.
                 For m As Integer = 1 To UBound(arr_file_word) Step 1
                     arr_word = arr_word & " " & arr_file_word(m)
                     InStr(Trim(arr_word), cmb_radio_online(k).Text)
-                    If Trim(arr_word) = Trim(cmb_radio_online(k).Text) Then
-                        key = q
-                    End If
                 Next
+                If Trim(arr_word) = Trim(cmb_radio_online(k).Text) Then
+                    key = q
+                End If
 
             Next
             ' ov_name keeps the whole entry, including its first word, not only the displayed
-            ' name.
-            ov_name(k) = arrHTML(key)
+            ' name. A row whose station matches no entry keeps none.
+            If key >= 0 Then
+                ov_name(k) = arrHTML(key)
+            End If
 
             ' "off" and an empty station both give an empty field, and "เปิดเพลง" gives "1". Any
             ' other mode stores the matched radio entry.

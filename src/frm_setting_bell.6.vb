@@ -72,7 +72,7 @@ Partial Public Class frm_setting_bell
                     ' listed by the piece before that dot. For example, "bell.mp3" appears as
                     ' "bell", while "a.b.mp3" is not listed.
                     Dim mp3() As String = Split(voices_, ".")
-                    If mp3(1) = "mp3" Then
+                    If UBound(mp3) > 0 AndAlso mp3(1) = "mp3" Then
                         cmb_voices2(i).Items.Add(mp3(0))
                     End If
                 Next
@@ -414,9 +414,8 @@ Partial Public Class frm_setting_bell
         stringSearchColumn = ""
         stringSearchNo = 0
         ' Entry i matches when its name words, joined with single spaces and trimmed, equal the
-        ' chosen text. The name is rebuilt one word at a time, so an entry whose name starts with
-        ' the chosen text in whole words also matches. When several entries match, the last one
-        ' wins. When none match, entry 0 is used.
+        ' chosen text. When several entries match, the last one wins. When none match, entry 0
+        ' is used.
         For i = 0 To UBound(strs)
             stringSearchRow = strs(i)
             Dim strsColumn() As String = stringSearchRow.Split(" ")
@@ -424,10 +423,10 @@ Partial Public Class frm_setting_bell
             For j = 1 To UBound(strsColumn)
                 stringSearchColumn = stringSearchColumn & " " & strsColumn(j)
                 Dim idx As Integer = InStr(Trim(stringSearchColumn), cmb_radio_online(select_).Text)
-                If Trim(stringSearchColumn) = Trim(cmb_radio_online(select_).Text) Then
-                    stringSearchNo = i
-                End If
             Next
+            If Trim(stringSearchColumn) = Trim(cmb_radio_online(select_).Text) Then
+                stringSearchNo = i
+            End If
         Next
 
         'select row

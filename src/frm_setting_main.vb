@@ -70,7 +70,7 @@ Public Class frm_setting_main
                 ' For a name like "bell1.mp3", index 0 is the name that is listed and index 1 is
                 ' the extension. Only names whose second part is "mp3" appear.
                 Part_file_type = Split(File_Name, ".")
-                If Part_file_type(1) = "mp3" Then
+                If UBound(Part_file_type) > 0 AndAlso Part_file_type(1) = "mp3" Then
                     cb_oot_a.Items.Add(Part_file_type(0))
                 End If
 
@@ -95,7 +95,7 @@ Public Class frm_setting_main
                     File_Name = Part_file(i)
                 Next i
                 Part_file_type = Split(File_Name, ".")
-                If Part_file_type(1) = "mp3" Then
+                If UBound(Part_file_type) > 0 AndAlso Part_file_type(1) = "mp3" Then
                     cb_oot_b.Items.Add(Part_file_type(0))
                 End If
             Next
@@ -143,7 +143,7 @@ Public Class frm_setting_main
                     File_Name = Part_file(i)
                 Next i
                 Part_file_type = Split(File_Name, ".")
-                If Part_file_type(1) = "mp3" Then
+                If UBound(Part_file_type) > 0 AndAlso Part_file_type(1) = "mp3" Then
                     cb_declare_a.Items.Add(Part_file_type(0))
                 End If
             Next
@@ -167,7 +167,7 @@ Public Class frm_setting_main
                     File_Name = Part_file(i)
                 Next i
                 Part_file_type = Split(File_Name, ".")
-                If Part_file_type(1) = "mp3" Then
+                If UBound(Part_file_type) > 0 AndAlso Part_file_type(1) = "mp3" Then
                     cb_declare_b.Items.Add(Part_file_type(0))
                 End If
             Next
@@ -194,7 +194,7 @@ Public Class frm_setting_main
         line_one = objReader.ReadLine
         ' Each station entry is separated by "|" and holds the stream address, then a space, then
         ' the display name. For example, "A Radio One" is shown as "Radio One".
-        strValue = line_one.Split(c)
+        strValue = Split(line_one, c)
         For i = 0 To UBound(strValue)
             line = strValue(i)
             line_one = line
@@ -482,12 +482,12 @@ Public Class frm_setting_main
             str_line = ""
             For j = 1 To UBound(str2)
                 str_line = str_line & " " & str2(j)
-                ' The name is compared each time another word is added. If no station matches,
-                ' index stays 0, so the first entry in the file is used.
-                If Trim(str_line) = Trim(cb_radio_online.Text) Then
-                    index = i
-                End If
             Next
+            ' The whole name is compared. If no station matches, index stays 0, so the first
+            ' entry in the file is used.
+            If Trim(str_line) = Trim(cb_radio_online.Text) Then
+                index = i
+            End If
         Next
         ' This keeps the full entry with its address, not just the display name. The radio preview
         ' and Save both need the address.

@@ -69,8 +69,8 @@ Public Class frm_usb
         ' the target folders on the card before copying, because CopyDirectory with overwrite True
         ' merges, and files removed from C:\GARVIRO_NET would otherwise stay on the card.
         If txt_cb.Text = "m" Then
-            ' On Error Resume Next skips a delete of a folder the card does not have yet. It also
-            ' skips any failed copy, and the success message below is shown either way.
+            ' On Error Resume Next skips a delete of a folder the card does not have yet. Err is
+            ' then cleared, so a failed copy that follows is what it holds for the message below.
             On Error Resume Next
 
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\music", True)
@@ -80,6 +80,7 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
 
+            Err.Clear()
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
@@ -100,6 +101,7 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
 
+            Err.Clear()
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\wifi", Trim(cmb_usb.Text) & "\GARVIRO_NET\wifi", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
@@ -118,6 +120,7 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
 
+            Err.Clear()
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
@@ -134,6 +137,7 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
+            Err.Clear()
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\wifi", Trim(cmb_usb.Text) & "\GARVIRO_NET\wifi", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
@@ -154,6 +158,7 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
 
+            Err.Clear()
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
@@ -171,6 +176,7 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
 
+            Err.Clear()
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\wifi", Trim(cmb_usb.Text) & "\GARVIRO_NET\wifi", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\update", Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\sound", Trim(cmb_usb.Text) & "\GARVIRO_NET\sound", True)
@@ -185,6 +191,7 @@ Public Class frm_usb
             ' Any other folder in it is deleted, and every folder under C:\GARVIRO_NET is copied,
             ' not just the named ones.
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET", True)
+            Err.Clear()
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder, Trim(cmb_usb.Text) & "\GARVIRO_NET", True)
         End If
 
@@ -199,6 +206,7 @@ Public Class frm_usb
             System.IO.Directory.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update", True)
 
 
+            Err.Clear()
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\code", Trim(cmb_usb.Text) & "\GARVIRO_NET\code", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\radio_online", Trim(cmb_usb.Text) & "\GARVIRO_NET\radio_online", True)
             My.Computer.FileSystem.CopyDirectory(My.Settings.DataFolder & "\reboot", Trim(cmb_usb.Text) & "\GARVIRO_NET\reboot", True)
@@ -208,12 +216,16 @@ Public Class frm_usb
             System.IO.File.Delete(Trim(cmb_usb.Text) & "\GARVIRO_NET\update\pluck_time_school_2.gambas")
         End If
         ' Restores the form to its state before the save. The message then reports the drive
-        ' letter that was written.
+        ' letter that was written, or the error of a failed copy.
         Label1.Text = ""
         cb_add_music.Visible = True
         cb_wifi.Visible = True
         cb_update.Visible = True
-        MessageBox.Show("บันทึกข้อมูล --> SD CARD " & (cmb_usb.Text) & " เรียบร้อย", "บันทึกข้อมูล")
+        If Err.Number <> 0 Then
+            MessageBox.Show("บันทึกข้อมูล --> SD CARD " & (cmb_usb.Text) & " ไม่สำเร็จ" & vbNewLine & Err.Description, "บันทึกข้อมูล")
+        Else
+            MessageBox.Show("บันทึกข้อมูล --> SD CARD " & (cmb_usb.Text) & " เรียบร้อย", "บันทึกข้อมูล")
+        End If
         Frm_main.CloseAllChildForm()
     End Sub
 

@@ -27,8 +27,10 @@ Public Class frm_wifi
         objReader = New StreamReader(pathh, Encoding.UTF8)
         LineBuffer = objReader.ReadLine()
         ' Only the first line is read. The SSID is the text before the first "|" and the password
-        ' is the text after it, so "net|ab|c" loads password "ab".
-        datalist = LineBuffer.Split("|")
+        ' is the rest, so "net|ab|c" loads password "ab|c"; an empty line or one without "|"
+        ' leaves the password blank.
+        datalist = Split(LineBuffer, "|", 2)
+        ReDim Preserve datalist(1)
         objReader.Close()
         objReader = Nothing
 

@@ -123,4 +123,17 @@ Public Class SdCardTests
         Assert.Equal("mwu", blank.txt_cb.Text)
         blank.Close()
     End Sub
+    <Fact>
+    Public Sub SdCard_AMissingSourceFolderIsReportedAsAFailure()
+        Dim data As String = NewData()
+        Directory.Delete(Path.Combine(data, "reboot"), True)
+        Dim target As String = Card("GARVIRO_NET/code/old.txt")
+        Dim f = OnCard(target)
+        f.cb_wifi.Checked = False
+        f.cb_update.Checked = False
+        Dim messages As String = Save(f)
+        Assert.DoesNotContain("เรียบร้อย", messages)
+        Assert.Contains("ไม่สำเร็จ", messages)
+        Assert.True(File.Exists(Path.Combine(target, "GARVIRO_NET/code/Mon.txt")))
+    End Sub
 End Class

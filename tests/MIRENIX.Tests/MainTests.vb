@@ -111,6 +111,24 @@ Public Class RebootTests
         Assert.Equal("Wed|22|45", ReadData(data, "reboot/reboot.txt"))
         Assert.Empty(MainWindow.MdiChildren)
     End Sub
+
+    <Fact>
+    Public Sub Reboot_ShortEmptyOrMissingFileShowsBlanks()
+        Dim data As String = NewData()
+        Dim file As String = Path.Combine(data, "reboot/reboot.txt")
+        IO.File.WriteAllText(file, "Mon|7")
+        MainWindow.tsm_reboot.PerformClick()
+        Dim f = Child(Of frm_reboot)()
+        Assert.Equal({"Mon", "7", ""}, {f.cmb_day.Text, f.cmb_hh.Text, f.cmb_mm.Text})
+        IO.File.WriteAllText(file, "")
+        f.btn_cal.PerformClick()
+        Assert.False(f.btn_save.Enabled)
+        IO.File.Delete(file)
+        MainWindow.CloseAllChildForm()
+        MainWindow.tsm_reboot.PerformClick()
+        f = Child(Of frm_reboot)()
+        Assert.Equal({"", "", ""}, {f.cmb_day.Text, f.cmb_hh.Text, f.cmb_mm.Text})
+    End Sub
 End Class
 
 Public Class RadioTests
@@ -163,5 +181,39 @@ Public Class RadioTests
         Assert.Equal("stop" & vbLf & "play http://localhost:8002/two" & vbLf, Played(Sub() f.btn_test_radio.PerformClick()))
         Assert.Equal("stop" & vbLf, Played(Sub() f.btn_stop.PerformClick()))
         Assert.Equal("stop" & vbLf, Played(Sub() f.Close()))
+    End Sub
+    <Fact>
+    Public Sub Radio_EmptyListOpensAndTakesTheFirstStation()
+        Dim data As String = NewData()
+        File.WriteAllText(Path.Combine(data, "radio_online/radio_online.txt"), "")
+        MainWindow.tsm_radio.PerformClick()
+        Dim f = Child(Of frm_add_del_radio)()
+        Assert.Empty(f.lb_radio_list.Items)
+        f.btn_add.PerformClick()
+        f.txt_radio.Text = "http://localhost:8003/three"
+        f.txt_note.Text = "Radio Three"
+        f.btn_save.PerformClick()
+        Assert.Equal("http://localhost:8003/three Radio Three", ReadData(data, "radio_online/radio_online.txt"))
+        Assert.Equal({"http://localhost:8003/three Radio Three"}, f.lb_radio_list.Items.Cast(Of String)())
+    End Sub
+
+    <Fact>
+    Public Sub Radio_EditAndDeleteChangeOnlyTheWholeEntry()
+        Dim data As String = NewData()
+        Dim list As String = Path.Combine(data, "radio_online/radio_online.txt")
+        Const Longer As String = "http://localhost:8001/one2 Radio One Two"
+        File.WriteAllText(list, "http://localhost:8001/one|" & Longer)
+        MainWindow.tsm_radio.PerformClick()
+        Dim f = Child(Of frm_add_del_radio)()
+        f.lb_radio_list.SelectedIndex = 0
+        f.btn_edit.PerformClick()
+        f.txt_note.Text = "Radio One"
+        f.btn_save.PerformClick()
+        Assert.Equal("http://localhost:8001/one Radio One|" & Longer, ReadData(data, "radio_online/radio_online.txt"))
+        File.WriteAllText(list, "http://localhost:8001/one|" & Longer)
+        f.btn_cal.PerformClick()
+        f.lb_radio_list.SelectedIndex = 0
+        Answer(DialogResult.Yes, Sub() f.btn_del.PerformClick())
+        Assert.Equal({Longer}, f.lb_radio_list.Items.Cast(Of String)())
     End Sub
 End Class

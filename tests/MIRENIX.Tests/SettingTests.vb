@@ -66,6 +66,29 @@ Public Class SettingMainTests
         Assert.Equal("stop" & vbLf, Played(Sub() f.btn_stop.PerformClick()))
     End Sub
 
+    <Fact>
+    Public Sub SettingMain_StationWhoseNameStartsALaterOnePlaysAndSavesItsOwnAddress_AndNoDotFileIsSkipped()
+        Dim data As String = NewData()
+        File.WriteAllText(Path.Combine(data, "radio_online/radio_online.txt"), "http://localhost:8001/one Radio One|http://localhost:8003/three Radio One FM")
+        File.WriteAllText(Path.Combine(data, "sound/bell/readme"), "")
+        Dim f = Open()
+        Assert.Equal({"bell1", "bell2"}, Items(f.cb_oot_a))
+        Assert.Equal("Radio One", f.cb_radio_online.Text)
+        Assert.Equal("stop" & vbLf & "play http://localhost:8001/one" & vbLf, Played(Sub() f.btn_test_radio.PerformClick()))
+        f.btn_edit.PerformClick()
+        f.btn_save.PerformClick()
+        Assert.Equal(Saved, ReadData(data, "code/Setting.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub SettingMain_OpensWithAnEmptyStationList()
+        Dim data As String = NewData()
+        File.WriteAllText(Path.Combine(data, "radio_online/radio_online.txt"), "")
+        Dim f = Open()
+        Assert.Empty(f.cb_radio_online.Items)
+        Assert.Equal("th", f.cb_lang.Text)
+    End Sub
+
     ''' <summary>Sets the clock label as Timer1 does, presses the button and waits for time_now's tick.</summary>
     Private Shared Function Announce(ByVal f As frm_setting_main, ByVal clock As String) As String
         Return Played(Sub()
@@ -145,6 +168,34 @@ Public Class SettingBellTests
         Assert.False(f.cb_day_on.Checked)
         Assert.False(f.GroupBox1.Enabled)
         Assert.True(f.btn_edit.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Bell_StationWhoseNameStartsALaterOnePlaysAndSavesItsOwnAddress()
+        Dim data As String = NewData()
+        File.WriteAllText(Path.Combine(data, "radio_online/radio_online.txt"), "http://localhost:8001/one Radio One|http://localhost:8003/three Radio One FM")
+        Dim expected() As String = Fields(data, "Mon")
+        Dim f = Open(MainWindow.tsm_mon)
+        f.btn_edit.PerformClick()
+        Assert.Equal("stop" & vbLf & "play http://localhost:8001/one" & vbLf, Played(Sub() f.btn_play_sound3.PerformClick()))
+        f.btn_save.PerformClick()
+        Assert.Equal(expected, Fields(data, "Mon"))
+    End Sub
+
+    <Fact>
+    Public Sub Bell_OpensAndSavesWithAnEmptyStationList_AndSkipsAVoiceFileWithoutDot()
+        Dim data As String = NewData()
+        File.WriteAllText(Path.Combine(data, "radio_online/radio_online.txt"), "")
+        File.WriteAllText(Path.Combine(data, "sound/time/th/voices/notes"), "")
+        Dim f = Open(MainWindow.tsm_mon)
+        Assert.Equal({""}, f.cmb_radio_online3.Items.Cast(Of String)())
+        Assert.Equal({"", "lunch", "morning"}, f.cmb_voices1.Items.Cast(Of String)().OrderBy(Function(s) s))
+        f.btn_edit.PerformClick()
+        f.cmb_lang_loop1.Text = "en"
+        f.cmb_lang_loop1.Text = "th"
+        Assert.Equal({"", "lunch", "morning"}, f.cmb_voices2_1.Items.Cast(Of String)().OrderBy(Function(s) s))
+        f.btn_save.PerformClick()
+        Assert.Equal("th,male,,", Fields(data, "Mon")(10))
     End Sub
 
     <Fact>
