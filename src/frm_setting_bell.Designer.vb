@@ -942,9 +942,9 @@ Partial Class frm_setting_bell
         Me.lbl_time5.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.lbl_time5.Size = New System.Drawing.Size(63, 20)
         Me.lbl_time5.TabIndex = 550
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
+        Me.InitializePeriods12To8()
+        Me.InitializePeriods8To4()
+        Me.InitializePeriods4To1()
 
     End Sub
 
