@@ -374,7 +374,7 @@ Partial Public Class frm_setting_bell
         Dim rowradio As String = ""
         Dim arr_word As String = ""
 
-        Dim sw As StreamReader
+        Dim sr As StreamReader
         Dim pw As String = ""
 
         Dim k As Integer = 0
@@ -383,10 +383,10 @@ Partial Public Class frm_setting_bell
 
         ' Only the first line of radio_online.txt is read. The file must exist; an empty file
         ' gives no entry to match.
-        sw = New StreamReader(file_radio_online, System.Text.Encoding.Default)
-        rowradio = sw.ReadLine
-        sw.Close()
-        sw = Nothing
+        sr = New StreamReader(file_radio_online, System.Text.Encoding.Default)
+        rowradio = sr.ReadLine
+        sr.Close()
+        sr = Nothing
 
         ' Entries are separated by "|". In each entry the first space-separated word is skipped,
         ' and the rest is the name shown in cmb_radio_online.
@@ -402,7 +402,6 @@ Partial Public Class frm_setting_bell
                 ' match, the last one in the file wins.
                 For m As Integer = 1 To UBound(arr_file_word) Step 1
                     arr_word = arr_word & " " & arr_file_word(m)
-                    InStr(Trim(arr_word), cmb_radio_online(k).Text)
                 Next
                 If Trim(arr_word) = Trim(cmb_radio_online(k).Text) Then
                     key = q
@@ -570,35 +569,35 @@ Partial Public Class frm_setting_bell
         Dim rowcode3 As String = ""
         Dim rowcode4 As String = ""
         file_code = (My.Settings.DataFolder & "\code\p0.txt")
-        Dim sw As StreamReader
+        Dim sr As StreamReader
         ' Only the first line is read, as UTF-8. For an empty file ReadLine gives Nothing, and
         ' VB's Trim turns that into "", so the file adds nothing.
-        sw = New StreamReader(file_code, Encoding.UTF8)
+        sr = New StreamReader(file_code, Encoding.UTF8)
 
-        rowcode = sw.ReadLine
-        sw.Close()
-        sw = Nothing
+        rowcode = sr.ReadLine
+        sr.Close()
+        sr = Nothing
 
         file_code = (My.Settings.DataFolder & "\code\p1.txt")
-        sw = New StreamReader(file_code, Encoding.UTF8)
+        sr = New StreamReader(file_code, Encoding.UTF8)
 
-        rowcode2 = sw.ReadLine
-        sw.Close()
-        sw = Nothing
+        rowcode2 = sr.ReadLine
+        sr.Close()
+        sr = Nothing
 
         file_code = (My.Settings.DataFolder & "\code\p2.txt")
-        sw = New StreamReader(file_code, Encoding.UTF8)
+        sr = New StreamReader(file_code, Encoding.UTF8)
 
-        rowcode3 = sw.ReadLine
-        sw.Close()
-        sw = Nothing
+        rowcode3 = sr.ReadLine
+        sr.Close()
+        sr = Nothing
 
         file_code = (My.Settings.DataFolder & "\code\p3.txt")
-        sw = New StreamReader(file_code, Encoding.UTF8)
+        sr = New StreamReader(file_code, Encoding.UTF8)
 
-        rowcode4 = sw.ReadLine
-        sw.Close()
-        sw = Nothing
+        rowcode4 = sr.ReadLine
+        sr.Close()
+        sr = Nothing
 
         new_code_all = ""
         ' The order p0, p1, p2, p3 is the order of the saved schedule, and trimming removes any

@@ -422,7 +422,6 @@ Partial Public Class frm_setting_bell
             stringSearchColumn = ""
             For j = 1 To UBound(strsColumn)
                 stringSearchColumn = stringSearchColumn & " " & strsColumn(j)
-                Dim idx As Integer = InStr(Trim(stringSearchColumn), cmb_radio_online(select_).Text)
             Next
             If Trim(stringSearchColumn) = Trim(cmb_radio_online(select_).Text) Then
                 stringSearchNo = i

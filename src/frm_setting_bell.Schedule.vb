@@ -1,8 +1,6 @@
 Partial Public Class frm_setting_bell
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Dim pag As String = ""
     Dim day_on As String = ""
     Dim lang_loop0 As String = ""
